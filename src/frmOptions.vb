@@ -34,6 +34,8 @@ Public Class frmOptions
             Else
                 Me.udEntireVerse.Value = CInt(Math.Max(Me.udEntireVerse.Minimum, My.Settings.timerEntireSeconds))
             End If
+            AddHandler Me.udFirstWord.ValueChanged, AddressOf txtFirstWordSeconds_TextChanged
+            AddHandler Me.udEntireVerse.ValueChanged, AddressOf txtEntireVerseSeconds_TextChanged
             Me.chkBook.Checked = My.Settings.soundsBook
             Me.chkReference.Checked = My.Settings.soundsReference
             Me.chkGoodJob.Checked = My.Settings.soundsGoodJob
