@@ -24,14 +24,18 @@ Module Drive
     End Function
 
     ''' <summary>
-    ''' Shows the dialog as frmQuiz does, modal, does what a user does in it, and closes it.
+    ''' Shows the dialog as frmQuiz does, modal, does what a user does in it, and closes it. A failure
+    ''' is thrown after the dialog has closed, not into its message loop.
     ''' </summary>
     Sub WhileShown(dialog As Form, action As Action)
+        Dim failure As Exception = Nothing
         Dim ticker As New Timer With {.Interval = 50}
         AddHandler ticker.Tick, Sub()
                                     ticker.Stop()
                                     Try
                                         action()
+                                    Catch ex As Exception
+                                        failure = ex
                                     Finally
                                         dialog.Close()
                                     End Try
@@ -39,6 +43,7 @@ Module Drive
         ticker.Start()
         dialog.ShowDialog()
         ticker.Dispose()
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
     ''' <summary>
