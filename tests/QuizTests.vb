@@ -70,15 +70,15 @@ Public Class QuizTests
 
     <Fact>
     Sub ATimerAtItsMaximumEndsTheVerseWithAnError()
-        For Each timer As String In {"Start", "Finish"}
+        For Each firstWord As Boolean In {True, False}
             ResetSettings("Matthew 5:3 Matthew 5:4 ")
-            quiz.My.MySettings.Default.timerFirst = timer = "Start"
-            quiz.My.MySettings.Default.timerEntire = timer = "Finish"
+            quiz.My.MySettings.Default.timerFirst = firstWord
+            quiz.My.MySettings.Default.timerEntire = Not firstWord
             Dim q As New frmQuiz
             Dim o = OptionsOf(q)
             Dim key = QuizMe(q)
-            Dim bar As ProgressBar = Field(q, "_pb" & timer)
-            Dim ticker As Timer = Field(q, "_tmr" & timer)
+            Dim bar = If(firstWord, q.pbStart, q.pbFinish)
+            Dim ticker = If(firstWord, q.tmrStart, q.tmrFinish)
             Assert.True(ticker.Enabled)
             bar.Value = bar.Maximum
 
