@@ -452,6 +452,11 @@ Public Class frmOptions
     End Sub
 
     Private Sub dgvScoring_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles dgvScoring.RowPrePaint
+        ' Color comes from the percent text in column 1, converted to Integer.
+        setCellPercentColor(Me.dgvScoring.Rows(e.RowIndex), Me.dgvScoring.Rows(e.RowIndex).Cells(0), Me.dgvScoring.Rows(e.RowIndex).Cells(1).Value)
+        setCellPercentColor(Me.dgvScoring.Rows(e.RowIndex), Me.dgvScoring.Rows(e.RowIndex).Cells(1), Me.dgvScoring.Rows(e.RowIndex).Cells(1).Value)
+        setCellPercentColor(Me.dgvScoring.Rows(e.RowIndex), Me.dgvScoring.Rows(e.RowIndex).Cells(2), Me.dgvScoring.Rows(e.RowIndex).Cells(1).Value)
+        setCellPercentColor(Me.dgvScoring.Rows(e.RowIndex), Me.dgvScoring.Rows(e.RowIndex).Cells(3), Me.dgvScoring.Rows(e.RowIndex).Cells(1).Value)
     End Sub
 
     Private Sub dgvSession_RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs) Handles dgvSession.RowPrePaint

@@ -115,6 +115,21 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Sub OverAllRowsArePaintedInTheColourOfTheFloorsNowSet()
+        ResetSettings()
+        Settings.statistics = "Matthew 5:3_3_2|"
+        Dim o = OptionsOf(New frmQuiz)
+        Assert.Equal(o.lblRed.BackColor, RowColour(o.dgvScoring, "Matthew 5:3"))
+        WhileShown(o, Sub()
+                          o.tabs.SelectedTab = o.tabSettings
+                          o.udBottomGreen.Value = 40
+                          o.tabs.SelectedTab = o.tabScoring
+                          o.dgvScoring.Refresh()
+                      End Sub)
+        Assert.Equal(o.lblGreen.BackColor, RowColour(o.dgvScoring, "Matthew 5:3"))
+    End Sub
+
+    <Fact>
     Sub TheSelectedScoreRowsBecomeThePool()
         ResetSettings("Matthew 5:3 ")
         Settings.statistics = "Matthew 6:11_1_0|Matthew 6:33_1_0|Matthew 5:5_1_1|"
