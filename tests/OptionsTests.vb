@@ -187,6 +187,23 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Sub TheColoursAndCheckedVersesAreReadBackFromTheSavedFile()
+        ResetSettings()
+        Dim o = OptionsOf(New frmQuiz)
+        Dim colours = {o.lblGreen.BackColor, o.lblYellow.BackColor, o.lblRed.BackColor}
+        Dim verses = {o.tvContent.Nodes(0).FirstNode.FirstNode, o.tvContent.Nodes(0).LastNode.LastNode}
+        For Each verse In verses
+            verse.Checked = True
+        Next
+        WhileShown(o, Sub() Click(o.btnClose))
+
+        Settings.Reload()
+        o = New frmOptions
+        Assert.Equal(colours, {o.lblGreen.BackColor, o.lblYellow.BackColor, o.lblRed.BackColor})
+        Assert.Equal(verses.Select(Function(v) CStr(v.Tag)), o.keyPool.Cast(Of String))
+    End Sub
+
+    <Fact>
     Sub AGradingColourIsStoredAndItsTextStaysReadable()
         ResetSettings()
         Dim o = OptionsOf(New frmQuiz)
