@@ -402,7 +402,7 @@ Public Class frmOptions
         If Me.tabs.SelectedTab Is Me.tabVerses Then
             unselectAllNodes(Me.tvContent.Nodes)
         ElseIf Me.tabs.SelectedTab Is Me.tabSettings Then
-            Me.chkFirstWord.Checked = My.Settings.timerFirst
+            Me.chkFirstWord.Checked = False
             Me.chkEntireVerse.Checked = False
             Me.udFirstWord.Value = 7
             Me.udEntireVerse.Value = 45

@@ -61,9 +61,9 @@ Public Class frmQuiz
 
     Private Sub pickVerse()
         Randomize()
-        ' Assigning a Double to an Integer rounds to the nearest whole number, so with 4
-        ' verses Rnd() * 3 = 2.6 gives index 3; the index stays within 0 to Count - 1.
-        Dim index As Integer = Rnd() * (options.keyPool.Count - 1)
+        ' Int cuts Rnd() * Count down to a whole number, so each index from 0 to Count - 1
+        ' is equally likely.
+        Dim index As Integer = Int(Rnd() * options.keyPool.Count)
         If index < 0 Or index > options.keyPool.Count - 1 Then
             currentKey = "all done"
             Return
@@ -250,7 +250,7 @@ Public Class frmQuiz
         ' soundedEndError is cleared before the loop, so all the filled words together play a
         ' single error sound.
         For i As Integer = currentWordIndex To currentWordCount - 1
-            updateRtf("-", False)
+            updateRtf("-", i = currentWordCount - 1)
         Next
         soundedEndError = False
         ' Only a verse with no errors leaves the pool; warnings do not count against it.
@@ -260,7 +260,7 @@ Public Class frmQuiz
             options.keyPool.Remove(Me.currentKey)
             setTitle()
             If options.keyPool.Count = 0 Then
-                If MsgBox("You've completed all of the selected verses!  Would you like to quiz on the selected verses?", MsgBoxStyle.Question Or MsgBoxStyle.Critical Or MsgBoxStyle.YesNo, "Round completed") = vbYes Then
+                If MsgBox("You've completed all of the selected verses!  Would you like to quiz on the selected verses?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Round completed") = vbYes Then
                     options.addSelectedKeys(options.tvContent.Nodes)
                     Me.btnQuiz_doClick()
                     Return True
