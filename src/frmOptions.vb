@@ -34,8 +34,8 @@ Public Class frmOptions
             Else
                 Me.udEntireVerse.Value = CInt(Math.Max(Me.udEntireVerse.Minimum, My.Settings.timerEntireSeconds))
             End If
-            AddHandler Me.udFirstWord.ValueChanged, AddressOf txtFirstWordSeconds_TextChanged
-            AddHandler Me.udEntireVerse.ValueChanged, AddressOf txtEntireVerseSeconds_TextChanged
+            AddHandler Me.udFirstWord.ValueChanged, AddressOf udFirstWord_ValueChanged
+            AddHandler Me.udEntireVerse.ValueChanged, AddressOf udEntireVerse_ValueChanged
             Me.chkBook.Checked = My.Settings.soundsBook
             Me.chkReference.Checked = My.Settings.soundsReference
             Me.chkGoodJob.Checked = My.Settings.soundsGoodJob
@@ -301,11 +301,11 @@ Public Class frmOptions
         My.Settings.timerEntire = Me.chkEntireVerse.Checked
     End Sub
 
-    Private Sub txtFirstWordSeconds_TextChanged(sender As Object, e As EventArgs)
+    Private Sub udFirstWord_ValueChanged(sender As Object, e As EventArgs)
         My.Settings.timerFirstSeconds = CInt(Math.Max(Me.udFirstWord.Value, Me.udFirstWord.Minimum))
     End Sub
 
-    Private Sub txtEntireVerseSeconds_TextChanged(sender As Object, e As EventArgs)
+    Private Sub udEntireVerse_ValueChanged(sender As Object, e As EventArgs)
         My.Settings.timerEntireSeconds = CInt(Math.Max(Me.udEntireVerse.Value, Me.udEntireVerse.Minimum))
     End Sub
 
@@ -519,7 +519,7 @@ Public Class frmOptions
         Me.lblGreen.ForeColor = calcForeColor(Me.lblGreen.BackColor)
     End Sub
 
-    Private Sub lblYellowRed_Click(sender As Object, e As EventArgs) Handles lblYellow.Click
+    Private Sub lblYellow_Click(sender As Object, e As EventArgs) Handles lblYellow.Click
         Dim dialog As New ColorDialog()
         dialog.FullOpen = True
         dialog.Color = Me.lblYellow.BackColor
@@ -528,7 +528,7 @@ Public Class frmOptions
         dialog.Dispose()
     End Sub
 
-    Private Sub lblYellowRed_BackColorChanged(sender As Object, e As EventArgs) Handles lblYellow.BackColorChanged
+    Private Sub lblYellow_BackColorChanged(sender As Object, e As EventArgs) Handles lblYellow.BackColorChanged
         If Not isInit Then My.Settings.yellowColor = Me.lblYellow.BackColor
         Me.lblYellow.ForeColor = calcForeColor(Me.lblYellow.BackColor)
     End Sub
