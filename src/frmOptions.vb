@@ -132,7 +132,7 @@ Public Class frmOptions
 
     Private Sub frmOptions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Find first selected value and expand to show it
-        findFirstSelctedVerse(Me.tvContent.Nodes)
+        findFirstSelectedVerse(Me.tvContent.Nodes)
     End Sub
 
     ''' <summary>
@@ -269,14 +269,14 @@ Public Class frmOptions
     ''' <summary>
     ''' Depth-first; stops at the first checked node and expands its ancestors.
     ''' </summary>
-    Private Function findFirstSelctedVerse(nodes As TreeNodeCollection) As Boolean
+    Private Function findFirstSelectedVerse(nodes As TreeNodeCollection) As Boolean
         For Each n As TreeNode In nodes
             If n.Checked Then
                 expandNodesUpward(n)
                 n.EnsureVisible()
                 Return True
             Else
-                If findFirstSelctedVerse(n.Nodes) Then Return True
+                If findFirstSelectedVerse(n.Nodes) Then Return True
             End If
         Next
         Return False
