@@ -144,15 +144,15 @@ Public Class frmOptions
         Dim r As Integer = c.R
         Dim g As Integer = c.G
         Dim b As Integer = c.B
-        Dim abr As Double = 0
+        Dim factor As Double = 0
         If (r + g + b) / 3 > 127 Then
-            abr = 0.75
+            factor = 0.75
         Else
-            abr = 1.5
+            factor = 1.5
         End If
-        r *= abr
-        g *= abr
-        b *= abr
+        r *= factor
+        g *= factor
+        b *= factor
         If r > 255 Then r = 255
         If g > 255 Then g = 255
         If b > 255 Then b = 255

@@ -142,12 +142,12 @@ Public Class frmQuiz
                 Dim workTo As String = newWord.ToLower
                 Dim sndFrom As String = cSoundex.translate(workFrom, workFrom.Length)
                 Dim sndTo As String = cSoundex.translate(workTo, workTo.Length)
-                Dim id As Integer = cDamerauLevenshtein.distance(sndFrom, sndTo, 10)
+                Dim editDistance As Integer = cDamerauLevenshtein.distance(sndFrom, sndTo, 10)
                 ' The Damerau-Levenshtein distance between the two codes is divided by the
                 ' length of the plain expected word. For a 10-letter word, a distance of up to
                 ' 3 still counts as close, but only if both codes start with the same
                 ' character.
-                If sndFrom(0) = sndTo(0) And (id / workFrom.Length <= 0.3) Then
+                If sndFrom(0) = sndTo(0) And (editDistance / workFrom.Length <= 0.3) Then
                     closeEnough = True
                 Else
                     wrong = True
