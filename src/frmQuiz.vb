@@ -17,7 +17,7 @@ Public Class frmQuiz
     Private verseErrorCount As Integer = 0
     Private verseWarningCount As Integer = 0
 
-    Private soundedEndError As Boolean = False
+    Private soundedError As Boolean = False
 
     Private WithEvents snd As New Media.SoundPlayer
     Private options As New frmOptions
@@ -223,7 +223,7 @@ Public Class frmQuiz
         If Not String.IsNullOrEmpty(newWord) Then
             ' Clearing the flag lets each submitted word play its own error sound at most
             ' once.
-            soundedEndError = False
+            soundedError = False
             updateRtf(newWord, Asc(keyChar) = Keys.Enter)
             tmrStart.Stop()
             txtWord.Text = ""
@@ -246,13 +246,13 @@ Public Class frmQuiz
     ''' round has started, so the caller leaves the text box showing.
     ''' </summary>
     Private Function addMissingText() As Boolean
-        soundedEndError = False
-        ' soundedEndError is cleared before the loop, so all the filled words together play a
+        soundedError = False
+        ' soundedError is cleared before the loop, so all the filled words together play a
         ' single error sound.
         For i As Integer = currentWordIndex To currentWordCount - 1
             updateRtf("-", i = currentWordCount - 1)
         Next
-        soundedEndError = False
+        soundedError = False
         ' Only a verse with no errors leaves the pool; warnings do not count against it.
         If verseErrorCount = 0 Then
             options.updateStats(Me.currentKey, True)
@@ -325,12 +325,12 @@ Public Class frmQuiz
 
     Private Sub soundError()
         If options.chkError.Checked Then
-            ' The sound plays once until soundedEndError is cleared, but every call still adds
+            ' The sound plays once until soundedError is cleared, but every call still adds
             ' to verseErrorCount.
-            If Not soundedEndError Then
+            If Not soundedError Then
                 snd.Stream = My.Resources._error1
                 snd.Play()
-                Me.soundedEndError = True
+                Me.soundedError = True
             End If
         End If
         verseErrorCount += 1
