@@ -216,7 +216,7 @@ Public Class frmQuiz
         If keyChar = "," Then
             Return
         End If
-        If Asc(keyChar) = 8 Then
+        If Asc(keyChar) = Keys.Back Then
             Return
         End If
         Dim newWord As String = txtWord.Text.Trim.ToLower.Replace("'", "’")
