@@ -253,14 +253,12 @@ Public Class frmOptions
         Dim sb As New Text.StringBuilder
         For Each r As DataGridViewRow In Me.dgvScoring.Rows
             If Not r.IsNewRow Then
-                Dim sb2 As New Text.StringBuilder
-                sb2.Append(r.Cells(0).Value.ToString)
-                sb2.Append("_")
-                sb2.Append(r.Cells(2).Value.ToString)
-                sb2.Append("_")
-                sb2.Append(r.Cells(3).Value.ToString)
-                sb2.Append("|")
-                sb.Append(sb2)
+                sb.Append(r.Cells(0).Value.ToString)
+                sb.Append("_")
+                sb.Append(r.Cells(2).Value.ToString)
+                sb.Append("_")
+                sb.Append(r.Cells(3).Value.ToString)
+                sb.Append("|")
             End If
         Next
         My.Settings.statistics = sb.ToString
